@@ -1,6 +1,3 @@
-Imports System.Globalization
-Imports Xunit
-
 Public Class ResourcesTests
 
     <Fact>
